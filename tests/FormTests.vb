@@ -64,9 +64,12 @@ Public Class FormTests
     <Fact>
     Public Sub GoLoadsTheTypedAddress()
         Dim addresses = Loads("WebBrowser4")
-        Find(Of TextBox)("TextBox1").Text = "http://www.example.org/page"
+        Dim box = Find(Of TextBox)("TextBox1")
+        box.Text = "http://www.example.org/page"
         Click("Button13")
-        Assert.Equal({"http://www.example.org/page"}, addresses)
+        box.Text = "www.example.org:8080/page"
+        Click("Button13")
+        Assert.Equal({"http://www.example.org/page", "http://www.example.org:8080/page"}, addresses)
     End Sub
 
     <Fact>

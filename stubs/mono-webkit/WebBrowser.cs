@@ -47,7 +47,8 @@ namespace Mono.WebKit
 			int colon = address.IndexOf (':');
 			if (address.Length == 0)
 				address = "about:blank";
-			else if (colon < 1 || !Uri.CheckSchemeName (address.Substring (0, colon)))
+			else if (colon < 1 || !Uri.CheckSchemeName (address.Substring (0, colon))
+				|| (colon + 1 < address.Length && char.IsDigit (address [colon + 1]))) // host:port
 				address = "http://" + address;
 			Uri uri;
 			if (!Uri.TryCreate (address, UriKind.Absolute, out uri))
