@@ -50,8 +50,7 @@ namespace Mono.WebKit
 			else if (colon < 1 || !Uri.CheckSchemeName (address.Substring (0, colon))
 				|| (colon + 1 < address.Length && char.IsDigit (address [colon + 1]))) // host:port
 				address = "http://" + address;
-			Uri uri;
-			if (!Uri.TryCreate (address, UriKind.Absolute, out uri))
+			if (!Uri.TryCreate (address, UriKind.Absolute, out _))
 				return;
 			history.RemoveRange (position + 1, history.Count - position - 1);
 			history.Add (address);
